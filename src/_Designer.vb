@@ -1,0 +1,56 @@
+Partial Class frmSeaMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents pbSelfTab As System.Windows.Forms.PictureBox
+    Friend WithEvents pbEmpTab As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRefTab As System.Windows.Forms.PictureBox
+    Friend WithEvents pbEduTab As System.Windows.Forms.PictureBox
+    Friend WithEvents pbMilTab As System.Windows.Forms.PictureBox
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents MainTableLayoutPanel As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents pbSettings As System.Windows.Forms.PictureBox
+    Friend WithEvents pbExit As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlSettings As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents fpanelSelf As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents fpanelEmp As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents fpanelEdu As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents fpanelMil As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents fpanelRef As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents EmpBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents AddButtonEmp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SelfInfoBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsSelf As dsSelf
+    Friend WithEvents CountEmp As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents DeleteButtonEmp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MoveFirstButtonEmp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MovePreviousButtonEmp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PositionEmp As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents MoveNextButtonEmp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MoveLastButtonEmp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SaveButtonEmp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents IDTextBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents txtSelfName As System.Windows.Forms.RichTextBox
+    Friend WithEvents txtSelfStreetAddress As System.Windows.Forms.RichTextBox
+    Friend WithEvents txtSelfCity As System.Windows.Forms.RichTextBox
+    Friend WithEvents txtSelfState As System.Windows.Forms.RichTextBox
+    Friend WithEvents txtSelfZip As System.Windows.Forms.RichTextBox
+    Friend WithEvents txtSelfPhone As System.Windows.Forms.RichTextBox
+    Friend WithEvents txtSelfEmail As System.Windows.Forms.RichTextBox
+    Friend WithEvents chkSelfEdit As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ReferencesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsRef As dsReferences
+    Friend WithEvents IDTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents NameTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents PhoneTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents AddressTextBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents EmailTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents CompanyTextBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents RelationshipTextBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents IDTextBox2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents EmployersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsEmp As DataSet1
+End Class

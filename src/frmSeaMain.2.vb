@@ -1,0 +1,38 @@
+Partial Public Class frmSeaMain
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+
+#Region "Varibles used for the Data Base files"
+
+    ''' <summary>
+    ''' Paths are fixed when the form is created and point to the executable's folder, not the
+    ''' current working directory.
+    ''' </summary>
+    Public xSelfDataBaseData As String = My.Application.Info.DirectoryPath & "\\xmlDataSelf.xml"
+    Public xEmpDataBaseData As String = My.Application.Info.DirectoryPath & "\\xmlDataEmp.xml"
+    Public xEduDataBaseData As String = My.Application.Info.DirectoryPath & "\\xmlDataEdu.xml"
+    Public xMilDataBaseData As String = My.Application.Info.DirectoryPath & "\\xmlDataMil.xml"
+    Public xRefDataBaseData As String = My.Application.Info.DirectoryPath & "\\xmlDataRef.xml"
+
+#End Region
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            ' Managed components are touched only on an explicit Dispose, not from a finalizer.
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            ' Runs even if disposing the components throws.
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+End Class
