@@ -21,6 +21,20 @@ Partial Public Class frmSeaMain
         InitializeComponent()
     End Sub
 
+    ''' <summary>
+    ''' Mono's ContainerControl.Validate is not implemented: it returns True and validates nothing, so
+    ''' the text of the box that still has the focus would never reach its record before a Save. This
+    ''' pushes that box's bindings, as Validate does on Windows, and then calls the base.
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        If ActiveControl IsNot Nothing Then
+            For Each focusedBinding As Binding In ActiveControl.DataBindings
+                focusedBinding.WriteValue()
+            Next
+        End If
+        Return MyBase.Validate()
+    End Function
+
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -44,4 +44,42 @@ Friend Module Ui
         Return {main.xSelfDataBaseData, main.xEmpDataBaseData, main.xEduDataBaseData, main.xMilDataBaseData, main.xRefDataBaseData}
     End Function
 
+    ''' <summary>
+    ''' The five sections in tab order: each tab picture, its panel, its navigator and a visible field.
+    ''' </summary>
+    Function Sections(main As frmSeaMain) As (Tab As PictureBox, Panel As Control, Navigator As BindingNavigator, Field As RichTextBox)()
+        Return {(main.pbSelfTab, main.fpanelSelf, main.SelfInfoBindingNavigator, main.txtSelfName),
+                (main.pbEmpTab, main.fpanelEmp, main.EmpBindingNavigator, main.txtEmpCompanyName),
+                (main.pbEduTab, main.fpanelEdu, main.EduBindingNavigator, main.txtEduSchoolName),
+                (main.pbMilTab, main.fpanelMil, main.MilBindingNavigator, main.BranchTextBox),
+                (main.pbRefTab, main.fpanelRef, main.RefBindingNavigator, main.NameTextBox1)}
+    End Function
+
+    Function SaveButton(navigator As BindingNavigator) As ToolStripItem
+        Return navigator.Items.Cast(Of ToolStripItem).Last()
+    End Function
+
+    ''' <summary>
+    ''' Types into a field as a user does: the field takes the focus and its text changes.
+    ''' </summary>
+    Sub TypeInto(field As RichTextBox, text As String)
+        field.Focus()
+        field.Text = text
+    End Sub
+
+    ''' <summary>
+    ''' Raises a control's protected event method (OnClick, OnMouseEnter...), as the mouse does.
+    ''' </summary>
+    Sub Raise(control As Control, eventMethod As String, Optional args As EventArgs = Nothing)
+        GetType(Control).GetMethod(eventMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {If(args, EventArgs.Empty)})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' A tab picture shows its "1" image when its first pixel has the highlighted shade.
+    ''' </summary>
+    Function Highlighted(tab As PictureBox) As Boolean
+        Return CType(tab.Image, Bitmap).GetPixel(0, 0) = VelbeNo.My.Resources.btn_self1.GetPixel(0, 0)
+    End Function
+
 End Module

@@ -1,0 +1,78 @@
+''' <summary>
+''' Exit ends the process with End, so this runs the real VelbeNo.exe under Mono as a child process
+''' and drives it with xdotool, as a user would.
+''' </summary>
+Public Class ExitTests
+
+    <Fact>
+    Public Sub ExitKeepsTheCommittedEditSavesTheSettingsAndEndsTheProgram()
+        Dim selfTab, nameField, exitPicture As Size
+        Dim selfFile As String = Nothing
+        OnSta(Sub()
+                  Dim main As frmSeaMain = StartMain()
+                  Raise(main.pbSelfTab, "OnClick")
+                  selfTab = Spot(main, main.pbSelfTab)
+                  nameField = Spot(main, main.txtSelfName)
+                  exitPicture = Spot(main, main.pbExit)
+                  selfFile = main.xSelfDataBaseData
+              End Sub)
+        Dim settingsHome As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Dim start As New ProcessStartInfo("mono", "VelbeNo.exe") With {.UseShellExecute = False, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
+        start.EnvironmentVariables("XDG_DATA_HOME") = settingsHome
+
+        Using program As Process = Process.Start(start)
+            Dim window As Point = WaitForWindow("VelbeNo")
+            ClickAt(window + selfTab)
+            ClickAt(window + nameField)
+            Xdotool("type --delay 50 ""Exit Test""")
+            Xdotool("key Tab")
+            ClickAt(window + exitPicture)
+            Assert.True(program.WaitForExit(30000), "the program did not end")
+        End Using
+
+        Assert.Contains("<Name>Exit Test</Name>", File.ReadAllText(selfFile))
+        Assert.NotEmpty(Directory.GetFiles(settingsHome, "user.config", SearchOption.AllDirectories))
+    End Sub
+
+    ''' <summary>
+    ''' A point a quarter of the way into a control, from the window's corner. Mono lays the child's
+    ''' fields out a few pixels higher than this process does, so the point stays clear of the edges.
+    ''' </summary>
+    Private Shared Function Spot(main As Form, control As Control) As Size
+        Return CType(main.PointToClient(control.PointToScreen(New Point(control.Width \ 2, control.Height \ 4))), Size)
+    End Function
+
+    Private Shared Function WaitForWindow(title As String) As Point
+        Dim deadline As Date = Date.Now.AddSeconds(30)
+        Do
+            Dim found As String = Xdotool("search --onlyvisible --name ""^" & title & "$""").Trim()
+            If found <> "" Then
+                Threading.Thread.Sleep(1000)
+                Dim geometry As String = Xdotool("getwindowgeometry --shell " & found.Split(ControlChars.Lf)(0))
+                Return New Point(ShellValue(geometry, "X"), ShellValue(geometry, "Y"))
+            End If
+            Assert.True(Date.Now < deadline, "no window titled " & title)
+            Threading.Thread.Sleep(250)
+        Loop
+    End Function
+
+    Private Shared Function ShellValue(shellLines As String, name As String) As Integer
+        Return CInt(shellLines.Split(ControlChars.Lf).First(Function(line) line.StartsWith(name & "=")).Substring(name.Length + 1))
+    End Function
+
+    ''' <summary>
+    ''' Mono misses a press and release sent at once, so the button is held for a moment.
+    ''' </summary>
+    Private Shared Sub ClickAt(point As Point)
+        Xdotool("mousemove " & point.X & " " & point.Y & " sleep 0.3 mousedown 1 sleep 0.2 mouseup 1 sleep 0.5")
+    End Sub
+
+    Private Shared Function Xdotool(arguments As String) As String
+        Using tool As Process = Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim output As String = tool.StandardOutput.ReadToEnd()
+            tool.WaitForExit()
+            Return output
+        End Using
+    End Function
+
+End Class
