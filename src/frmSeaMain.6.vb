@@ -132,6 +132,35 @@ Partial Public Class frmSeaMain
             Me.TopMost = False
         End If
     End Sub
+    ''' <summary>
+    ''' ClickCopy always follows the "Left-click copies text to clipboard" box.
+    ''' </summary>
+    Private Sub chkCopyField_CheckedChanged(sender As Object, e As EventArgs) Handles chkCopyField.CheckedChanged
+        ClickCopy = chkCopyField.Checked
+    End Sub
+
+    ''' <summary>
+    ''' Runs beside each field's own MouseDown handler. While ClickCopy is set, a left-button press in
+    ''' app mode also puts the whole text of the field on the clipboard.
+    ''' </summary>
+    Private Sub Field_MouseDown(sender As Object, e As MouseEventArgs) Handles txtSelfName.MouseDown,
+            txtSelfStreetAddress.MouseDown, txtSelfCity.MouseDown, txtSelfState.MouseDown,
+            txtSelfZip.MouseDown, txtSelfPhone.MouseDown, txtSelfEmail.MouseDown, txtSelfCustomField.MouseDown,
+            txtEmpCompanyName.MouseDown, txtEmpStreetAddress.MouseDown, txtEmpCity.MouseDown, txtEmpState.MouseDown,
+            txtEmpZip.MouseDown, txtEmpPhone.MouseDown, txtEmpSupervisorName.MouseDown, txtEmpSupervisorTitle.MouseDown,
+            txtEmpYourTitle.MouseDown, txtEmpDatesEmployed.MouseDown, txtEmpReasonForLeaving.MouseDown,
+            txtEmpStartingEndingPay.MouseDown, txtEmpDuties.MouseDown, txtEduSchoolName.MouseDown,
+            txtEduLocation.MouseDown, txtEduDatesAttended.MouseDown, txtEduGraduationDate.MouseDown,
+            txtEduMajor.MouseDown, txtEduDegree.MouseDown, txtEduGPA.MouseDown, txtEduHonors.MouseDown,
+            BranchTextBox.MouseDown, Dates_ServedTextBox.MouseDown, Type_of_DischargeTextBox.MouseDown,
+            Honors___AwardsTextBox.MouseDown, NameTextBox1.MouseDown, PhoneTextBox1.MouseDown,
+            AddressTextBox.MouseDown, EmailTextBox1.MouseDown, CompanyTextBox.MouseDown, RelationshipTextBox.MouseDown
+        If chkSelfEdit.Checked = True Then Exit Sub
+        If ClickCopy = True AndAlso e.Button = MouseButtons.Left Then
+            Clipboard.SetDataObject(DirectCast(sender, RichTextBox).Text)
+        End If
+    End Sub
+
     Private Sub NameTextBox_TextChanged(sender As Object, e As EventArgs) Handles txtSelfName.TextChanged
 
     End Sub

@@ -60,19 +60,4 @@ Public Class ExitTests
         Return CInt(shellLines.Split(ControlChars.Lf).First(Function(line) line.StartsWith(name & "=")).Substring(name.Length + 1))
     End Function
 
-    ''' <summary>
-    ''' Mono misses a press and release sent at once, so the button is held for a moment.
-    ''' </summary>
-    Private Shared Sub ClickAt(point As Point)
-        Xdotool("mousemove " & point.X & " " & point.Y & " sleep 0.3 mousedown 1 sleep 0.2 mouseup 1 sleep 0.5")
-    End Sub
-
-    Private Shared Function Xdotool(arguments As String) As String
-        Using tool As Process = Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Dim output As String = tool.StandardOutput.ReadToEnd()
-            tool.WaitForExit()
-            Return output
-        End Using
-    End Function
-
 End Class

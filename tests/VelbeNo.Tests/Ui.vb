@@ -82,4 +82,33 @@ Friend Module Ui
         Return CType(tab.Image, Bitmap).GetPixel(0, 0) = VelbeNo.My.Resources.btn_self1.GetPixel(0, 0)
     End Function
 
+    ''' <summary>
+    ''' Sends real input with xdotool, while this thread's forms keep answering it.
+    ''' </summary>
+    Function Xdotool(arguments As String) As String
+        Using tool As Process = Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim output As Threading.Tasks.Task(Of String) = tool.StandardOutput.ReadToEndAsync()
+            While Not tool.HasExited
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            End While
+            Application.DoEvents()
+            Return output.Result
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Mono misses a press and release sent at once, so the button is held for a moment.
+    ''' </summary>
+    Sub ClickAt(point As Point, Optional button As Integer = 1)
+        Xdotool($"mousemove {point.X} {point.Y} sleep 0.3 mousedown {button} sleep 0.2 mouseup {button} sleep 0.5")
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a little way into a control, where a field's text begins.
+    ''' </summary>
+    Sub ClickOn(control As Control, Optional button As Integer = 1)
+        ClickAt(control.PointToScreen(New Point(20, control.Height \ 2)), button)
+    End Sub
+
 End Module
