@@ -4,11 +4,13 @@ Partial Public Class frmSeaMain
     Private Sub frmSeaMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Any version.txt in C:\Temp is removed at every start; the existence check keeps
-        ' DeleteFile from running when there is nothing to delete.
+        ' the delete from running when there is nothing to delete. IO.File.Delete takes the name as
+        ' FileExists does: under Mono, My.Computer.FileSystem.DeleteFile turns its backslashes into
+        ' folders and misses the downloaded file.
         Dim File As String = "C:\\Temp\version.txt"
 
         If My.Computer.FileSystem.FileExists(File) = True Then
-            My.Computer.FileSystem.DeleteFile("C:\\Temp\\version.txt")
+            IO.File.Delete(File)
         End If
 
         ' Reload rereads the stored settings and drops unsaved in-memory changes, so the

@@ -333,7 +333,7 @@ Partial Public Class frmSeaMain
 
         ' This has no Try. A missing file or unreadable path raises an exception out of this
         ' handler.
-        Dim FileString As String = My.Computer.FileSystem.ReadAllText("C:\\Temp\\version.txt")
+        Dim FileString As String = My.Computer.FileSystem.ReadAllText("C:\\Temp\version.txt")
         ' The file must hold at least five characters, or Substring throws. Text after the fifth
         ' character is ignored.
         Dim V2 As String = FileString.Substring(0, 5)
