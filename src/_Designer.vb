@@ -14,6 +14,7 @@ Partial Class frmSeaMain
     Friend WithEvents pnlSettings As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CustomizeInterfaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents fpanelSelf As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents fpanelEmp As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents fpanelEdu As System.Windows.Forms.FlowLayoutPanel

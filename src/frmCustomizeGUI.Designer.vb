@@ -96,7 +96,7 @@ Partial Class frmCustomizeGUI
         Me.tabMil.Name = "tabMil"
         Me.tabMil.Size = New System.Drawing.Size(388, 324)
         Me.tabMil.TabIndex = 3
-        Me.tabMil.Text = "Employers"
+        Me.tabMil.Text = "Military"
         Me.tabMil.UseVisualStyleBackColor = True
         '
         'tabRef

@@ -147,8 +147,12 @@ Partial Public Class frmSeaMain
     ''' <summary>
     ''' Shows the default instance of the help form without blocking this window.
     ''' </summary>
-    Private Sub pbAbout_Click(sender As Object, e As EventArgs) Handles pbAbout.Click
+    Private Sub pbAbout_Click(sender As Object, e As EventArgs) Handles pbAbout.Click, AboutToolStripMenuItem.Click, HelpToolStripMenuItem.Click
         frmHelp.Show()
+    End Sub
+
+    Private Sub CustomizeInterfaceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CustomizeInterfaceToolStripMenuItem.Click
+        frmCustomizeGUI.Show()
     End Sub
     Private Sub pbExit_Click(sender As Object, e As EventArgs) Handles pbExit.Click
 

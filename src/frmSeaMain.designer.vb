@@ -55,6 +55,7 @@ Partial Class frmSeaMain
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CustomizeInterfaceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MainTableLayoutPanel = New System.Windows.Forms.TableLayoutPanel()
         Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel()
         Me.pbSelfTab = New System.Windows.Forms.PictureBox()
@@ -677,9 +678,9 @@ Partial Class frmSeaMain
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem, Me.HelpToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem, Me.HelpToolStripMenuItem, Me.CustomizeInterfaceToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
-        Me.ContextMenuStrip1.Size = New System.Drawing.Size(117, 48)
+        Me.ContextMenuStrip1.Size = New System.Drawing.Size(188, 70)
         '
         'AboutToolStripMenuItem
         '
@@ -692,6 +693,12 @@ Partial Class frmSeaMain
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(116, 22)
         Me.HelpToolStripMenuItem.Text = "Help"
+        '
+        'CustomizeInterfaceToolStripMenuItem
+        '
+        Me.CustomizeInterfaceToolStripMenuItem.Name = "CustomizeInterfaceToolStripMenuItem"
+        Me.CustomizeInterfaceToolStripMenuItem.Size = New System.Drawing.Size(187, 22)
+        Me.CustomizeInterfaceToolStripMenuItem.Text = "Customize Interface..."
         '
         'MainTableLayoutPanel
         '
@@ -2270,6 +2277,7 @@ Partial Class frmSeaMain
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(908, 427)
+        Me.ContextMenuStrip = Me.ContextMenuStrip1
         Me.Controls.Add(Me.MainTableLayoutPanel)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
