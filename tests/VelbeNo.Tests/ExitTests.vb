@@ -32,6 +32,7 @@ Public Class ExitTests
 
         Assert.Contains("<Name>Exit Test</Name>", File.ReadAllText(selfFile))
         Assert.NotEmpty(Directory.GetFiles(settingsHome, "user.config", SearchOption.AllDirectories))
+        Directory.Delete(settingsHome, recursive:=True)
     End Sub
 
     ''' <summary>

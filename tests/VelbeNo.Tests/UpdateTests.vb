@@ -37,6 +37,7 @@ Public Class UpdateTests
                 Assert.Equal("Version 1.0.0 is currently installed. The latest version available is 7.6.5.", shown)
             Finally
                 server.Kill()
+                File.Delete(versionFile)
             End Try
         End Using
     End Sub
