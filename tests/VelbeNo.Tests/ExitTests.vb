@@ -20,8 +20,9 @@ Public Class ExitTests
         Dim start As New ProcessStartInfo("mono", "VelbeNo.exe") With {.UseShellExecute = False, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
         start.EnvironmentVariables("XDG_DATA_HOME") = settingsHome
 
+        Dim before As String() = WindowsTitled("VelbeNo")
         Using program As Process = Process.Start(start)
-            Dim window As Point = WaitForWindow("VelbeNo")
+            Dim window As Point = WaitForNewWindow("VelbeNo", before)
             ClickAt(window + selfTab)
             ClickAt(window + nameField)
             Xdotool("type --delay 50 ""Exit Test""")
@@ -43,18 +44,26 @@ Public Class ExitTests
         Return CType(main.PointToClient(control.PointToScreen(New Point(control.Width \ 2, control.Height \ 4))), Size)
     End Function
 
-    Private Shared Function WaitForWindow(title As String) As Point
+    ''' <summary>
+    ''' Waits for a window with the title that was not there before, and gives its corner.
+    ''' </summary>
+    Private Shared Function WaitForNewWindow(title As String, before As String()) As Point
         Dim deadline As Date = Date.Now.AddSeconds(30)
         Do
-            Dim found As String = Xdotool("search --onlyvisible --name ""^" & title & "$""").Trim()
-            If found <> "" Then
-                Threading.Thread.Sleep(1000)
-                Dim geometry As String = Xdotool("getwindowgeometry --shell " & found.Split(ControlChars.Lf)(0))
-                Return New Point(ShellValue(geometry, "X"), ShellValue(geometry, "Y"))
-            End If
-            Assert.True(Date.Now < deadline, "no window titled " & title)
+            For Each window As String In WindowsTitled(title).Except(before)
+                Dim geometry As String = Xdotool("getwindowgeometry --shell " & window)
+                If geometry.Contains("X=") Then
+                    Threading.Thread.Sleep(1000)
+                    Return New Point(ShellValue(geometry, "X"), ShellValue(geometry, "Y"))
+                End If
+            Next
+            Assert.True(Date.Now < deadline, "no new window titled " & title)
             Threading.Thread.Sleep(250)
         Loop
+    End Function
+
+    Private Shared Function WindowsTitled(title As String) As String()
+        Return Xdotool("search --onlyvisible --name ""^" & title & "$""").Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
     End Function
 
     Private Shared Function ShellValue(shellLines As String, name As String) As Integer
