@@ -132,6 +132,7 @@ Partial Public Class frmSeaMain
             Me.TopMost = False
         End If
     End Sub
+
     ''' <summary>
     ''' ClickCopy always follows the "Left-click copies text to clipboard" box.
     ''' </summary>
