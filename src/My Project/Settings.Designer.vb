@@ -16,53 +16,38 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")>
-        Public Property boolSelf() As Boolean
+        Public ReadOnly Property boolSelf() As Boolean
             Get
                 Return CType(Me("boolSelf"), Boolean)
             End Get
-            Set
-                Me("boolSelf") = Value
-            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")>
-        Public Property boolEmp() As Boolean
+        Public ReadOnly Property boolEmp() As Boolean
             Get
                 Return CType(Me("boolEmp"), Boolean)
             End Get
-            Set
-                Me("boolEmp") = Value
-            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")>
-        Public Property boolEdu() As Boolean
+        Public ReadOnly Property boolEdu() As Boolean
             Get
                 Return CType(Me("boolEdu"), Boolean)
             End Get
-            Set
-                Me("boolEdu") = Value
-            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")>
-        Public Property boolMil() As Boolean
+        Public ReadOnly Property boolMil() As Boolean
             Get
                 Return CType(Me("boolMil"), Boolean)
             End Get
-            Set
-                Me("boolMil") = Value
-            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")>
-        Public Property boolRef() As Boolean
+        Public ReadOnly Property boolRef() As Boolean
             Get
                 Return CType(Me("boolRef"), Boolean)
             End Get
-            Set
-                Me("boolRef") = Value
-            End Set
         End Property
     End Class
 
