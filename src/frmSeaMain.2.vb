@@ -35,6 +35,25 @@ Partial Public Class frmSeaMain
         Return MyBase.Validate()
     End Function
 
+    ''' <summary>
+    ''' Mono's BindingNavigator moves and adds without validating the form first, so the focused box's
+    ''' text would miss the record in view. Mono raises ItemClicked before the button's own Click.
+    ''' </summary>
+    Private Sub Navigator_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles SelfInfoBindingNavigator.ItemClicked, EmpBindingNavigator.ItemClicked, EduBindingNavigator.ItemClicked, MilBindingNavigator.ItemClicked, RefBindingNavigator.ItemClicked
+        Validate()
+    End Sub
+
+    ''' <summary>
+    ''' Mono's BindingSource.AddNew leaves the view where it was; this moves it to a row just added
+    ''' that is still new, so the rows read from the files at start do not move the view.
+    ''' </summary>
+    Private Sub BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles SelfInfoBindingSource.ListChanged, EmployersBindingSource.ListChanged, EducationBindingSource.ListChanged, MilitaryBindingSource.ListChanged, ReferencesBindingSource.ListChanged
+        Dim source As BindingSource = CType(sender, BindingSource)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(source(e.NewIndex), DataRowView).IsNew Then
+            source.Position = e.NewIndex
+        End If
+    End Sub
+
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -161,7 +161,9 @@ Partial Public Class frmSeaMain
         My.Application.SaveMySettingsOnExit = True
 
         ' EndEdit commits any row still being edited in the bound controls into the datasets.
-        ' Without it, WriteXml would leave out the last pending change.
+        ' Without it, WriteXml would leave out the last pending change. Mono's EndEdit does not
+        ' pull the focused box's text into its row, so Validate brings it in first.
+        Validate()
         ReferencesBindingSource.EndEdit()
         EmployersBindingSource.EndEdit()
         SelfInfoBindingSource.EndEdit()
