@@ -5,7 +5,7 @@
 Public Class ExitTests
 
     <Fact>
-    Public Sub ExitKeepsTheCommittedEditSavesTheSettingsAndEndsTheProgram()
+    Public Sub ExitKeepsTheFocusedFieldsTextSavesTheSettingsAndEndsTheProgram()
         Dim selfTab, nameField, exitPicture As Size
         Dim selfFile As String = Nothing
         OnSta(Sub()
@@ -26,7 +26,6 @@ Public Class ExitTests
             ClickAt(window + selfTab)
             ClickAt(window + nameField)
             Xdotool("type --delay 50 ""Exit Test""")
-            Xdotool("key Tab")
             ClickAt(window + exitPicture)
             Assert.True(program.WaitForExit(30000), "the program did not end")
         End Using

@@ -30,39 +30,40 @@ Public Class RecordTests
     Public Sub EachSectionAddsMovesAndDeletesRecords()
         OnSta(Sub()
                   Dim main As frmSeaMain = StartMain()
-                  For Each section In Sections(main)
+                  Dim files As String() = DataFiles(main)
+                  For index As Integer = 0 To 4
+                      Dim section = Sections(main)(index)
                       Raise(section.Tab, "OnClick")
                       Dim nav As BindingNavigator = section.Navigator
-                      Dim before As Integer = nav.BindingSource.Count
 
-                      ' Under Mono a new record is added at the end while the view stays put, so the
-                      ' user moves to it before typing.
-                      nav.AddNewItem.PerformClick()
-                      nav.MoveLastItem.PerformClick()
+                      ' As a user does: type, Add new, type, move; the focused field's text goes with
+                      ' the record it was typed for. The first start has already added a Self record.
+                      If nav.BindingSource.Count = 0 Then nav.AddNewItem.PerformClick()
                       TypeInto(section.Field, "first")
-                      SaveButton(nav).PerformClick()
-                      nav.AddNewItem.PerformClick()
-                      nav.MoveLastItem.PerformClick()
+                      ClickOn(nav.AddNewItem)
+                      Assert.Equal("", section.Field.Text)
                       TypeInto(section.Field, "second")
+                      ClickOn(nav.MoveFirstItem)
+                      Assert.Equal("first", section.Field.Text)
                       SaveButton(nav).PerformClick()
-                      Assert.Equal(before + 2, nav.BindingSource.Count)
-                      Assert.Equal((before + 2).ToString(), nav.PositionItem.Text)
+                      Dim saved As String = File.ReadAllText(files(index))
+                      Assert.Contains(">first<", saved)
+                      Assert.Contains(">second<", saved)
 
+                      nav.MoveLastItem.PerformClick()
+                      Assert.Equal("2", nav.PositionItem.Text)
                       nav.MovePreviousItem.PerformClick()
                       Assert.Equal("first", section.Field.Text)
                       nav.MoveNextItem.PerformClick()
                       Assert.Equal("second", section.Field.Text)
-                      nav.MoveFirstItem.PerformClick()
-                      Assert.Equal("1", nav.PositionItem.Text)
-                      nav.MoveLastItem.PerformClick()
 
                       nav.DeleteItem.PerformClick()
                       SaveButton(nav).PerformClick()
-                      Assert.Equal(before + 1, nav.BindingSource.Count)
+                      Assert.Equal(1, nav.BindingSource.Count)
                       Assert.Equal("first", section.Field.Text)
                   Next
 
-                  For Each path As String In DataFiles(main)
+                  For Each path As String In files
                       Dim saved As String = File.ReadAllText(path)
                       Assert.Contains(">first<", saved)
                       Assert.DoesNotContain("second", saved)

@@ -111,4 +111,11 @@ Friend Module Ui
         ClickAt(control.PointToScreen(New Point(20, control.Height \ 2)), button)
     End Sub
 
+    ''' <summary>
+    ''' Clicks a toolbar button with the mouse: Mono raises the toolbar's ItemClicked for that, not for PerformClick.
+    ''' </summary>
+    Sub ClickOn(item As ToolStripItem)
+        ClickAt(item.Owner.PointToScreen(New Point(item.Bounds.X + item.Width \ 2, item.Bounds.Y + item.Height \ 2)))
+    End Sub
+
 End Module
