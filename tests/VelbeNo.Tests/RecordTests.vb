@@ -30,9 +30,10 @@ Public Class RecordTests
     Public Sub EachSectionAddsMovesAndDeletesRecords()
         OnSta(Sub()
                   Dim main As frmSeaMain = StartMain()
+                  Dim all = Sections(main)
                   Dim files As String() = DataFiles(main)
                   For index As Integer = 0 To 4
-                      Dim section = Sections(main)(index)
+                      Dim section = all(index)
                       Raise(section.Tab, "OnClick")
                       Dim nav As BindingNavigator = section.Navigator
 
