@@ -114,10 +114,15 @@ Partial Public Class frmSeaMain
 
     Private Sub pbSettings_Click(sender As Object, e As EventArgs) Handles pbSettings.Click
         TabSelected = "Settings"
-        ' This call blocks the UI thread until the download ends, with no progress dialog, a
-        ' timeout of 100000 ms (100 s) and an overwrite of any existing file. If the download
-        ' fails, an exception is raised before the settings page is shown.
-        My.Computer.Network.DownloadFile("http://www.updates.example/bin/version.txt", "C:\\Temp\version.txt", "", "", False, 100000, True)
+        ' The download runs on a worker thread, so the settings page shows at once, with no
+        ' progress dialog, a timeout of 100000 ms (100 s) and an overwrite of any existing file.
+        ' A failed download writes no file, and Check for Updates says so.
+        Threading.Tasks.Task.Run(Sub()
+                                     Try
+                                         My.Computer.Network.DownloadFile("http://www.updates.example/bin/version.txt", "C:\\Temp\version.txt", "", "", False, 100000, True)
+                                     Catch _Exception As Exception
+                                     End Try
+                                 End Sub)
         pbSelfTab.Image = My.Resources.btn_self0
         pbEmpTab.Image = My.Resources.btn_emp0
         pbEduTab.Image = My.Resources.btn_edu0

@@ -332,12 +332,19 @@ Partial Public Class frmSeaMain
 
         Dim V1 As String = My.Application.Info.Version.ToString
 
-        ' This has no Try. A missing file or unreadable path raises an exception out of this
-        ' handler.
-        Dim FileString As String = My.Computer.FileSystem.ReadAllText("C:\\Temp\version.txt")
-        ' The file must hold at least five characters, or Substring throws. Text after the fifth
-        ' character is ignored.
-        Dim V2 As String = FileString.Substring(0, 5)
+        ' The Settings tab's download writes this file. It is missing, empty or still open until a
+        ' download has finished, and then there is no version to show.
+        Dim FileString As String = ""
+        Try
+            FileString = My.Computer.FileSystem.ReadAllText("C:\\Temp\version.txt").TrimEnd()
+        Catch _Exception As IO.IOException
+        End Try
+        If FileString = "" Then
+            MessageBox.Show("Version " & V1.Substring(0, 5) & " is currently installed. The latest version has not been downloaded.")
+            Return
+        End If
+        ' At most the first five characters are shown; text after the fifth is ignored.
+        Dim V2 As String = FileString.Substring(0, Math.Min(5, FileString.Length))
         MessageBox.Show("Version " & V1.Substring(0, 5) & " is currently installed. The latest version available is " & V2 & ".")
 
     End Sub

@@ -24,7 +24,7 @@ Public Class UpdateTests
             Try
                 WaitUntilListening(port)
                 Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & port)
-                Dim shown As String = Nothing
+                Dim shown As New List(Of String)
                 OnSta(Sub()
                           Dim main As frmSeaMain = StartMain()
                           Raise(main.pbSelfTab, "OnClick")
@@ -32,14 +32,48 @@ Public Class UpdateTests
                           Assert.True(main.pnlSettings.Visible)
                           Assert.False(main.fpanelSelf.Visible)
                           Assert.True(Highlighted(main.pbSettings))
-                          shown = ReadMessageBox(Sub() main.btnUpdate.PerformClick())
+                          WaitForDownload("7.6.5 and more")
+                          shown.Add(ReadMessageBox(Sub() main.btnUpdate.PerformClick()))
+
+                          ' A version shorter than five characters is shown whole.
+                          File.WriteAllText(versionFile, "2.1" & vbLf)
+                          Raise(main.pbSettings, "OnClick")
+                          WaitForDownload("2.1" & vbLf)
+                          shown.Add(ReadMessageBox(Sub() main.btnUpdate.PerformClick()))
                       End Sub)
-                Assert.Equal("Version 1.0.0 is currently installed. The latest version available is 7.6.5.", shown)
+                Assert.Equal({"Version 1.0.0 is currently installed. The latest version available is 7.6.5.",
+                              "Version 1.0.0 is currently installed. The latest version available is 2.1."}, shown)
             Finally
                 server.Kill()
                 File.Delete(versionFile)
             End Try
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub SettingsTabShowsAtOnceWhileTheServerDoesNotAnswer()
+        ' The listener takes the connection but never answers it.
+        Dim silent As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        silent.Start()
+        Dim connection As Threading.Tasks.Task(Of Net.Sockets.TcpClient) = silent.AcceptTcpClientAsync()
+        Try
+            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & CType(silent.LocalEndpoint, Net.IPEndPoint).Port)
+            Dim shown As String = Nothing
+            OnSta(Sub()
+                      Dim main As frmSeaMain = StartMain()
+                      Dim clicked As Date = Date.Now
+                      Raise(main.pbSettings, "OnClick")
+                      Assert.True(Date.Now < clicked.AddSeconds(10))
+                      Assert.True(main.pnlSettings.Visible)
+                      shown = ReadMessageBox(Sub() main.btnUpdate.PerformClick())
+                  End Sub)
+            Assert.Equal("Version 1.0.0 is currently installed. The latest version has not been downloaded.", shown)
+        Finally
+            ' Closing the connection fails the download, which then removes its file.
+            If connection.Wait(10000) Then connection.Result.Close()
+            silent.Stop()
+            WaitUntil(Function() Not File.Exists(Download))
+        End Try
     End Sub
 
     <Fact>
@@ -55,6 +89,29 @@ Public Class UpdateTests
         FreePort = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
         probe.Stop()
     End Function
+
+    ''' <summary>
+    ''' The Settings tab downloads on a worker thread: waits until the file holds the stand-in's text
+    ''' and the download has let it go.
+    ''' </summary>
+    Private Shared Sub WaitForDownload(text As String)
+        WaitUntil(Function()
+                      Try
+                          Return File.ReadAllText(Download) = text
+                      Catch ex As IOException
+                          Return False
+                      End Try
+                  End Function)
+    End Sub
+
+    Private Shared Sub WaitUntil(condition As Func(Of Boolean))
+        Dim deadline As Date = Date.Now.AddSeconds(30)
+        Do Until condition()
+            Assert.True(Date.Now < deadline, "The download did not end.")
+            Application.DoEvents()
+            Threading.Thread.Sleep(100)
+        Loop
+    End Sub
 
     Private Shared Sub WaitUntilListening(port As Integer)
         Dim deadline As Date = Date.Now.AddSeconds(30)
