@@ -315,13 +315,14 @@ Partial Public Class frmSeaMain
 
     Public Sub DownloadFile(ByVal _URL As String,
              ByVal _SaveAs As String)
-        ' Any download failure is caught and not rethrown, so the caller gets no signal either
-        ' way.
+        ' A download failure is rethrown, so the caller knows that no file was written.
         Try
-            Dim _WebClient As New System.Net.WebClient()
-            'Downloads the resource with the specified URI to a local file.
-            _WebClient.DownloadFile(_URL, _SaveAs)
+            Using _WebClient As New System.Net.WebClient()
+                'Downloads the resource with the specified URI to a local file.
+                _WebClient.DownloadFile(_URL, _SaveAs)
+            End Using
         Catch _Exception As Exception
+            Throw
         End Try
     End Sub
 
