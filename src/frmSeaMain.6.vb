@@ -300,7 +300,7 @@ Partial Public Class frmSeaMain
         Process.Start("https://www.paypal.com/cgi-bin/webscr?cmd=_s-xclick&hosted_button_id=YOUR_BUTTON_ID")
     End Sub
 
-    Private Sub linkLabelPayPal_Click(sender As Object, e As EventArgs) Handles linkLabelPayPal.Click
+    Private Sub linkLabelPayPal_Click(sender As Object, e As EventArgs)
         Process.Start("https://www.paypal.com/cgi-bin/webscr?cmd=_s-xclick&hosted_button_id=YOUR_BUTTON_ID")
     End Sub
 
