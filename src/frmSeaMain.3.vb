@@ -171,7 +171,8 @@ Partial Public Class frmSeaMain
                 MilBindingNavigator.Visible = False
                 RefBindingNavigator.Visible = False
 
-                pbSelfTab.Image = My.Resources.btn_self1
+                pbSelfTab.Image = My.Resources.btn_self0
+                pbEmpTab.Image = My.Resources.btn_emp1
 
                 pnlSettings.Hide()
 
@@ -194,6 +195,9 @@ Partial Public Class frmSeaMain
                     EduBindingNavigator.Visible = True
                     MilBindingNavigator.Visible = False
                     RefBindingNavigator.Visible = False
+
+                    pbSelfTab.Image = My.Resources.btn_self0
+                    pbEduTab.Image = My.Resources.btn_edu1
 
                     pnlSettings.Dock = DockStyle.None
                     pnlSettings.Hide()
@@ -218,6 +222,9 @@ Partial Public Class frmSeaMain
                         EduBindingNavigator.Visible = False
                         MilBindingNavigator.Visible = True
                         RefBindingNavigator.Visible = False
+
+                        pbSelfTab.Image = My.Resources.btn_self0
+                        pbMilTab.Image = My.Resources.btn_mil1
 
                         pnlSettings.Dock = DockStyle.None
                         pnlSettings.Hide()
@@ -244,6 +251,9 @@ Partial Public Class frmSeaMain
                             MilBindingNavigator.Visible = False
                             RefBindingNavigator.Visible = True
 
+                            pbSelfTab.Image = My.Resources.btn_self0
+                            pbRefTab.Image = My.Resources.btn_ref1
+
                             pnlSettings.Dock = DockStyle.None
                             pnlSettings.Hide()
                             pnlSettings.Visible = False
@@ -267,6 +277,8 @@ Partial Public Class frmSeaMain
                             If My.MySettings.Default.boolSelf = False AndAlso My.MySettings.Default.boolEmp = False AndAlso My.MySettings.Default.boolEdu = False AndAlso My.MySettings.Default.boolMil = False AndAlso My.MySettings.Default.boolRef = False Then
                                 'start in settings if bools are all false
                                 TabSelected = "Settings"
+                                pbSelfTab.Image = My.Resources.btn_self0
+                                pbSettings.Image = My.Resources.btn_settings1
                                 pnlSettings.Dock = DockStyle.Fill
                                 pnlSettings.Visible = True
 
