@@ -107,23 +107,22 @@ Public Class UpdateTests
     Private Shared Sub WaitUntil(condition As Func(Of Boolean))
         Dim deadline As Date = Date.Now.AddSeconds(30)
         Do Until condition()
-            Assert.True(Date.Now < deadline, "The download did not end.")
+            Assert.True(Date.Now < deadline, "The wait timed out.")
             Application.DoEvents()
             Threading.Thread.Sleep(100)
         Loop
     End Sub
 
     Private Shared Sub WaitUntilListening(port As Integer)
-        Dim deadline As Date = Date.Now.AddSeconds(30)
-        Do
-            Try
-                Using New Net.Sockets.TcpClient("127.0.0.1", port)
-                End Using
-                Return
-            Catch ex As Net.Sockets.SocketException When Date.Now < deadline
-                Threading.Thread.Sleep(200)
-            End Try
-        Loop
+        WaitUntil(Function()
+                      Try
+                          Using New Net.Sockets.TcpClient("127.0.0.1", port)
+                          End Using
+                          Return True
+                      Catch ex As Net.Sockets.SocketException
+                          Return False
+                      End Try
+                  End Function)
     End Sub
 
     ''' <summary>
